@@ -9,7 +9,7 @@ Public NotInheritable Class Arquivo
     ''' Each call returns a new, unopened connection that the caller must open and dispose.
     ''' </summary>
     Private Shared Function ObterConexao() As MySqlConnection
-        Dim connectionString = "server=203.0.113.10;user id=db_user;Password=YOUR_PASSWORD;database=app_db;sslMode=Required"
+        Dim connectionString = My.Settings.ConnectionString
         Return New MySqlConnection(connectionString)
     End Function
 
@@ -35,7 +35,7 @@ Public NotInheritable Class Arquivo
                                 ' Columns 1 to 6 become subitems, so the table needs at least
                                 ' seven columns. With fewer, the read throws and the list keeps
                                 ' only the rows added so far.
-                                For x = 1 To 6
+                                For x As Integer = 1 To 6
                                     .SubItems.Add(reader(x)) 'Adiciona os valores do 'MySqlDataReader'.
                                 Next
 
@@ -72,7 +72,7 @@ Public NotInheritable Class Arquivo
                         'Loop para ler a consulta
                         While reader.Read
                             With ListView2.Items.Add(reader(0)) 'Adiciona o valor da primeira coluna do 'MySqlDataReader'.
-                                For x = 1 To 6
+                                For x As Integer = 1 To 6
                                     .SubItems.Add(reader(x)) 'Adiciona os valores do 'MySqlDataReader'.
                                 Next
                             End With
@@ -107,7 +107,7 @@ Public NotInheritable Class Arquivo
                         'Loop para ler a consulta
                         While reader.Read
                             With ListView3.Items.Add(reader(0)) 'Adiciona o valor da primeira coluna do 'MySqlDataReader'.
-                                For x = 1 To 6
+                                For x As Integer = 1 To 6
                                     .SubItems.Add(reader(x)) 'Adiciona os valores do 'MySqlDataReader'.
                                 Next
                             End With

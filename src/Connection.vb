@@ -35,7 +35,7 @@ Module Connection
             ' succeeds.
             If Conn.State = ConnectionState.Closed Then
 
-                StrConn = "server=203.0.113.10;user id=db_user;Password=YOUR_PASSWORD;database=app_db;sslMode=Required"
+                StrConn = My.Settings.ConnectionString
                 Conn.ConnectionString = StrConn
                 Conn.Open()
                 Result = True

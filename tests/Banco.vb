@@ -6,7 +6,7 @@
 Friend Module Banco
 
     Friend Const Programada = "2 -Executar Live Programada"
-    Friend Const SemServidor = "server=127.0.0.1;port=1;user id=db_user;Password=peldeno;database=app_db;SslMode=None"
+    Friend ReadOnly SemServidor As String = Global.PeldeNo.My.MySettings.Default.ConnectionString & ";port=1"
 
     Friend Sub Executar(sql As String, ParamArray valores() As Object)
         Using conexao As New MySqlConnection(Global.PeldeNo.My.MySettings.Default.ConnectionString)

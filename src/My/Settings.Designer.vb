@@ -42,7 +42,7 @@ Namespace My
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("E. South America Standard Time")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
         Public Property username() As String
             Get
                 Return CType(Me("username"),String)

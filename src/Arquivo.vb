@@ -9,8 +9,7 @@ Public NotInheritable Class Arquivo
     ''' Each call returns a new, unopened connection that the caller must open and dispose.
     ''' </summary>
     Private Shared Function ObterConexao() As MySqlConnection
-        Dim connectionString = My.Settings.ConnectionString
-        Return New MySqlConnection(connectionString)
+        Return New MySqlConnection(My.Settings.ConnectionString)
     End Function
 
     ''' <summary>
